@@ -222,6 +222,19 @@ Partial Public Class Form
 
   End Sub
 
+  ''' <summary>
+  ''' レイヤ構成コンボボックス選択時処理
+  ''' </summary>
+  Private Sub cobLayer1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobLayer1.SelectedIndexChanged
+    lblLayer1.Text = cobLayer1.SelectedItem
+  End Sub
+  Private Sub cobLayer2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobLayer2.SelectedIndexChanged
+    lblLayer2.Text = cobLayer2.SelectedItem
+  End Sub
+  Private Sub cobLayer3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobLayer3.SelectedIndexChanged
+    lblLayer3.Text = cobLayer3.SelectedItem
+  End Sub
+
 #End Region
 
 End Class

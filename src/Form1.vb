@@ -354,4 +354,44 @@ Partial Public Class Form
 
     End Sub
 
+    Private Sub rdb土木_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb土木.CheckedChanged
+        CadLayerMemberTabInitialProccess()
+    End Sub
+    Private Sub rdb機械_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb機械.CheckedChanged
+        CadLayerMemberTabInitialProccess()
+    End Sub
+    Private Sub rdb電気_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb電気.CheckedChanged
+        CadLayerMemberTabInitialProccess()
+    End Sub
+
+    Private Sub CadLayerMemberTabInitialProccess()
+        Dim tmpString As String()
+
+        '責任主体'
+        Call Me.cobLayer1.Items.Clear()
+        tmpString = {"S", "D", "C", "M"}
+        Me.cobLayer1.Items.AddRange(tmpString)
+
+        '図面オブジェクト'
+        Call Me.cobLayer2.Items.Clear()
+        If rdb土木.Checked = True Then
+            tmpString = {"TTL", "BGD", "BMK", "STR"}
+            Me.cobLayer2.Items.AddRange(tmpString)
+        End If
+        If rdb機械.Checked = True Then
+            tmpString = {"TTL", "BGD", "BMK", "STR", "MCH"}
+            Me.cobLayer2.Items.AddRange(tmpString)
+        End If
+        If rdb電気.Checked = True Then
+            tmpString = {"TTL", "BGD", "BMK", "STR"}
+            Me.cobLayer2.Items.AddRange(tmpString)
+        End If
+
+        '作図要素'
+        Call Me.cobLayer3.Items.Clear()
+        tmpString = {"FRAM", "LINE", "TXT", "HTXT", "DIM", "HCH"}
+        Me.cobLayer3.Items.AddRange(tmpString)
+
+    End Sub
+
 End Class
