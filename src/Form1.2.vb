@@ -36,7 +36,7 @@ Partial Public Class Form
           Me.cobDrawCategori.Items.Clear()
           strCombo = {"位置図", "全体一般図", "構造一般図", "配筋図", "防水工図防水工", "防水工図継手", _
                       "防水工図排水", "細部詳細図"}
-        Case "トンネル設計"
+        Case "トンネル構造物設計"
           Me.cobDrawCategori.Items.Clear()
           strCombo = {"位置図", "平面図", "全体一般図", "道路線形図", "縦断図", "標準横断図", _
                       "地質平面図", "地質・土質縦断図", "標準断面図", "トンネル標準断面図", "坑門工一般図", "用排水系統図", _
@@ -185,15 +185,13 @@ Partial Public Class Form
         Case "道路情報システム設計"
           Me.cobDrawCategori.Items.Clear()
           strCombo = {"位置図", "システム系統図", "システム構成図", "配線系統図", "機器配置図", "配管配線図"}
-        Case "河川管理施設管理システム設計"
+        Case "河川情報システム設計"
           Me.cobDrawCategori.Items.Clear()
           strCombo = {"位置図", "システム系統図", "システム構成図", "配線系統図", "機器配置図", "配管配線図"}
         Case "地震情報システム設計"
           Me.cobDrawCategori.Items.Clear()
           strCombo = {"位置図", "システム系統図", "システム構成図", "配線系統図", "機器配置図", "配管配線図"}
-        ' The Case label must equal the category combo's item text exactly for this list to be
-        ' loaded.
-        Case "土砂災害情報システム設計計"
+        Case "土砂災害情報システム設計"
           Me.cobDrawCategori.Items.Clear()
           strCombo = {"位置図", "敷地平面図", "システム系統図", "配線系統図", "機器配置図", "配管配線図"}
         Case "画像情報システム設計"
@@ -220,6 +218,33 @@ Partial Public Class Form
       Me.cobDrawCategori.Items.AddRange(strCombo)
     End If
 
+  End Sub
+
+  ''' <summary>
+  ''' ファイル名称の各部コンボボックス選択時処理
+  ''' </summary>
+  Private Sub cobLifeCycle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobLifeCycle.SelectedIndexChanged
+    lblライフサイクル.Text = cobLifeCycle.SelectedItem
+  End Sub
+  Private Sub cobNum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobNum.SelectedIndexChanged
+    lbl整理番号.Text = cobNum.SelectedItem
+  End Sub
+  Private Sub cobDrawNum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobDrawNum.SelectedIndexChanged
+    lbl図面番号.Text = cobDrawNum.SelectedItem
+  End Sub
+  Private Sub cobBackNum_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobBackNum.SelectedIndexChanged
+    lbl改定履歴.Text = cobBackNum.SelectedItem
+  End Sub
+  Private Sub cobFileName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobFileName.SelectedIndexChanged
+    '拡張子'
+    Select Case cobFileName.SelectedItem
+      Case "CADファイル名称"
+        lbl拡張子.Text = "P21"
+      Case "SAFファイル名称"
+        lbl拡張子.Text = "SAF"
+      Case "ラスタファイル名称"
+        lbl拡張子.Text = "TIF"
+    End Select
   End Sub
 
   ''' <summary>

@@ -35,4 +35,64 @@ Public Class OptionPaneTests
         End Using
     End Sub
 
+    ' CAD・SAF・ラスタファイル名称
+
+    <Fact>
+    Public Sub FileNameTabShowsEveryPartOfTheName()
+        Using f As Form = ShowMainWindow()
+            f.TabControl1.SelectedTab = f.TabPage2
+            f.rdbCAD土木.Checked = True
+            f.cobFileName.SelectedItem = "CADファイル名称"
+            f.cobLifeCycle.SelectedItem = "D"
+            f.cobNum.SelectedItem = "1"
+            f.cobCategori.SelectedItem = "道路設計"
+            f.cobDrawCategori.SelectedItem = "平面図"
+            f.cobDrawNum.SelectedItem = "001"
+            f.cobBackNum.SelectedItem = "Z"
+
+            Assert.Equal({"D", "1", "PL", "001", "Z", "P21"},
+                         {f.lblライフサイクル.Text, f.lbl整理番号.Text, f.lbl図面種類.Text, f.lbl図面番号.Text, f.lbl改定履歴.Text, f.lbl拡張子.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FileKindGivesItsExtension()
+        Using f As Form = ShowMainWindow()
+            f.rdbCAD電気.Checked = True
+            Dim extensions As New List(Of String)
+            For Each kind As String In {"CADファイル名称", "SAFファイル名称", "ラスタファイル名称"}
+                f.cobFileName.SelectedItem = kind
+                extensions.Add(f.lbl拡張子.Text)
+            Next
+            Assert.Equal({"P21", "SAF", "TIF"}, extensions)
+        End Using
+    End Sub
+
+    Private Function DrawingsOf(ByVal f As Form, ByVal category As String) As List(Of String)
+        f.cobCategori.SelectedItem = category
+        Return f.cobDrawCategori.Items.Cast(Of String)().ToList()
+    End Function
+
+    Private Function CodeOf(ByVal f As Form, ByVal drawing As String) As String
+        f.cobDrawCategori.SelectedItem = drawing
+        Return f.lbl図面種類.Text
+    End Function
+
+    <Fact>
+    Public Sub EveryCategoryLoadsItsOwnDrawingsAndEachDrawingItsCode()
+        Using f As Form = ShowMainWindow()
+            f.rdbCAD電気.Checked = True
+            Assert.Contains("敷地平面図", DrawingsOf(f, "土砂災害情報システム設計"))
+            Assert.Contains("システム構成図", DrawingsOf(f, "河川情報システム設計"))
+            Assert.Contains("機器据付図", DrawingsOf(f, "河川管理施設管理システム設計"))
+
+            f.rdbCAD土木.Checked = True
+            Assert.Contains("本体工補強鉄筋図", DrawingsOf(f, "トンネル構造物設計"))
+            Assert.Equal("GF", CodeOf(f, "地質・土質縦断図"))
+            Assert.Equal("RS", CodeOf(f, "本体工補強鉄筋図"))
+            DrawingsOf(f, "地下構造物設計")
+            Assert.Equal("DL", CodeOf(f, "細部構造部"))
+        End Using
+    End Sub
+
 End Class
