@@ -260,6 +260,34 @@ Partial Public Class Form
     lblLayer3.Text = cobLayer3.SelectedItem
   End Sub
 
+  ''' <summary>
+  ''' 尺度コンボボックス選択時処理: 2つの値の積を表示する。空欄の項目を選ぶと空欄にする。
+  ''' </summary>
+  Private Sub cob尺度_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cob尺度Cob1.SelectedIndexChanged, cob尺度Cob2.SelectedIndexChanged
+    If cob尺度Cob1.SelectedItem = "" Or cob尺度Cob2.SelectedItem = "" Then
+      lblAns.Text = ""
+    Else
+      lblAns.Text = Val(cob尺度Cob1.SelectedItem) * Val(cob尺度Cob2.SelectedItem)
+    End If
+  End Sub
+
+  ''' <summary>
+  ''' 基準色コンボボックス選択時処理: SXF の基準色の RGB を表示し、色見本を塗る。
+  ''' </summary>
+  Private Sub cobStdColor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobStdColor.SelectedIndexChanged
+    '黒, 赤, 緑, 青, 黄, マジェンタ, シアン, 白, 牡丹, 茶, 橙, 薄緑, 明青, 青紫, 明灰, 暗灰 の順
+    Dim StdColors As Color() = {Color.FromArgb(0, 0, 0), Color.FromArgb(255, 0, 0), Color.FromArgb(0, 255, 0), Color.FromArgb(0, 0, 255), _
+                                Color.FromArgb(255, 255, 0), Color.FromArgb(255, 0, 255), Color.FromArgb(0, 255, 255), Color.FromArgb(255, 255, 255), _
+                                Color.FromArgb(192, 0, 128), Color.FromArgb(192, 128, 64), Color.FromArgb(255, 128, 0), Color.FromArgb(128, 192, 128), _
+                                Color.FromArgb(0, 128, 255), Color.FromArgb(128, 64, 255), Color.FromArgb(192, 192, 192), Color.FromArgb(128, 128, 128)}
+    Dim StdColor As Color = StdColors(cobStdColor.SelectedIndex)
+
+    nudR.Value = StdColor.R
+    nudG.Value = StdColor.G
+    nudB.Value = StdColor.B
+    Panel1.BackColor = StdColor
+  End Sub
+
 #End Region
 
 End Class

@@ -95,4 +95,38 @@ Public Class OptionPaneTests
         End Using
     End Sub
 
+    ' 尺度
+
+    <Fact>
+    Public Sub ScaleTabShowsTheProduct()
+        Using f As Form = ShowMainWindow()
+            f.cob尺度Cob1.SelectedItem = "2.5"
+            f.cob尺度Cob2.SelectedItem = "500"
+            Assert.Equal("1250", f.lblAns.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ScaleProductKeepsDecimalsAndIsEmptyBesideAnEmptyItem()
+        Using f As Form = ShowMainWindow()
+            f.cob尺度Cob1.SelectedItem = "0.13"
+            Assert.Equal("", f.lblAns.Text)
+            f.cob尺度Cob2.SelectedItem = "1.5"
+            Assert.Equal("0.195", f.lblAns.Text)
+            f.cob尺度Cob1.SelectedIndex = 8
+            Assert.Equal("", f.lblAns.Text)
+        End Using
+    End Sub
+
+    ' 色
+
+    <Fact>
+    Public Sub ColourTabShowsTheStandardRgbAndSwatch()
+        Using f As Form = ShowMainWindow()
+            f.cobStdColor.SelectedItem = "牡丹"
+            Assert.Equal({192D, 0D, 128D}, {f.nudR.Value, f.nudG.Value, f.nudB.Value})
+            Assert.Equal(Color.FromArgb(192, 0, 128).ToArgb(), f.Panel1.BackColor.ToArgb())
+        End Using
+    End Sub
+
 End Class
