@@ -1,5 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks, which no registry serves: only the members
-' that the form's designer uses. A ShapeContainer is a transparent control that draws its lines.
+' that the form's designer uses. A ShapeContainer draws its lines on its parent, beneath the
+' parent's other controls (Mono paints a transparent control over its siblings), and stays hidden.
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape
@@ -26,15 +27,20 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Public ReadOnly Property Shapes As New List(Of Shape)
 
         Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-            BackColor = Color.Transparent
+            Visible = False
         End Sub
 
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
+            MyBase.OnParentChanged(e)
+            If Parent IsNot Nothing Then AddHandler Parent.Paint, AddressOf DrawShapes
+        End Sub
+
+        Private Sub DrawShapes(ByVal sender As Object, ByVal e As PaintEventArgs)
+            e.Graphics.TranslateTransform(Left, Top)
             For Each s As Shape In Shapes
                 s.Draw(e.Graphics)
             Next
+            e.Graphics.ResetTransform()
         End Sub
     End Class
 
