@@ -354,13 +354,7 @@ Partial Public Class Form
 
     End Sub
 
-    Private Sub rdb土木_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb土木.CheckedChanged
-        CadLayerMemberTabInitialProccess()
-    End Sub
-    Private Sub rdb機械_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb機械.CheckedChanged
-        CadLayerMemberTabInitialProccess()
-    End Sub
-    Private Sub rdb電気_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb電気.CheckedChanged
+    Private Sub rdb工種_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdb土木.CheckedChanged, rdb機械.CheckedChanged, rdb電気.CheckedChanged
         CadLayerMemberTabInitialProccess()
     End Sub
 
