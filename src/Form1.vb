@@ -195,7 +195,8 @@ Partial Public Class Form
         End Select
 
         'パス CALSCAD製図基準v2.0 に選択された項目に該当するファイルがあれば、ブラウザに表示する'
-        WebBrowser1.Url = New Uri(strFilePath & strFileName)
+        Dim uriPage As Uri = Nothing
+        If Uri.TryCreate(strFilePath & strFileName, UriKind.Absolute, uriPage) Then WebBrowser1.Url = uriPage
     End Sub
 
     Private Sub 全工種Enabled()

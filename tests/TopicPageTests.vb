@@ -25,11 +25,13 @@ Public Class TopicPageTests
     Public Sub SafTopicDisablesMechanicalUntilAnotherTopic()
         Using f As New Form()
             f.Show()
-            FieldOf("strFilePath").SetValue(f, PageFolder)
             Dim topics As System.Windows.Forms.TreeNodeCollection = f.TreeView1.Nodes(0).Nodes
 
+            ' 環境設定 not yet set: the buttons still follow the topic
             f.TreeView1.SelectedNode = topics.Cast(Of System.Windows.Forms.TreeNode)().Single(Function(n) n.Text = "SAFファイル名称")
             Assert.Equal({True, False, True}, {f.tsb土木.Enabled, f.tsb機械.Enabled, f.tsb電気.Enabled})
+
+            FieldOf("strFilePath").SetValue(f, PageFolder)
 
             f.TreeView1.SelectedNode = topics.Cast(Of System.Windows.Forms.TreeNode)().Single(Function(n) n.Text = "色")
             Assert.Equal({True, True, True}, {f.tsb土木.Enabled, f.tsb機械.Enabled, f.tsb電気.Enabled})
