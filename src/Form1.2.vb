@@ -8,7 +8,8 @@ Partial Public Class Form
   ''' </summary>
   Private Sub cobCategori_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cobCategori.SelectedIndexChanged
     'Combo配列
-    Dim strCombo() As String = {""}
+    Dim strCombo() As String = {}
+    Me.cobDrawCategori.Items.Clear()
 
     ' The three discipline blocks are separate If statements rather than ElseIf, so each one is
     ' tested in turn. A block fills the drawing list only while its own radio button is checked.

@@ -92,6 +92,11 @@ Public Class OptionPaneTests
             Assert.Equal("RS", CodeOf(f, "本体工補強鉄筋図"))
             DrawingsOf(f, "地下構造物設計")
             Assert.Equal("DL", CodeOf(f, "細部構造部"))
+
+            ' ダム施工機械設備 has no drawings of its own: the list empties
+            f.rdbCAD機械.Checked = True
+            DrawingsOf(f, "水門設備")
+            Assert.Empty(DrawingsOf(f, "ダム施工機械設備"))
         End Using
     End Sub
 
