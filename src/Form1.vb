@@ -131,14 +131,14 @@ Partial Public Class Form
         ' disabled and the file suffix is "CE" instead of "CME".
         Case "SAFファイル名称"
             工種土木EnabledTrue()
-            工種機械Enabled()
+            工種機械EnabledFalse()
             工種電気EnabledTrue()
             'ファイル名称を定義する'
             strFileName = "\" & "8SAFファイル名称" & "CE" & ".htm"
 
         Case "ラスタファイル名称"
             工種土木EnabledTrue()
-            工種機械Enabled()
+            工種機械EnabledFalse()
             工種電気EnabledTrue()
             'ファイル名称を定義する'
             strFileName = "\" & "9ラスタファイル名称" & "CE" & ".htm"
@@ -199,10 +199,10 @@ Partial Public Class Form
         If Uri.TryCreate(strFilePath & strFileName, UriKind.Absolute, uriPage) Then WebBrowser1.Url = uriPage
     End Sub
 
-    Private Sub 全工種Enabled()
-        工種土木Enabled()
-        工種機械Enabled()
-        工種電気Enabled()
+    Private Sub 全工種EnabledFalse()
+        工種土木EnabledFalse()
+        工種機械EnabledFalse()
+        工種電気EnabledFalse()
     End Sub
     Private Sub 全工種EnabledTrue()
         工種土木EnabledTrue()
@@ -211,15 +211,15 @@ Partial Public Class Form
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this and the next two routines set Enabled to False.
+    ''' This and the next two routines set Enabled to False.
     ''' </summary>
-    Private Sub 工種土木Enabled()
+    Private Sub 工種土木EnabledFalse()
         Me.tsb土木.Enabled = False
     End Sub
-    Private Sub 工種機械Enabled()
+    Private Sub 工種機械EnabledFalse()
         Me.tsb機械.Enabled = False
     End Sub
-    Private Sub 工種電気Enabled()
+    Private Sub 工種電気EnabledFalse()
         Me.tsb電気.Enabled = False
     End Sub
 
