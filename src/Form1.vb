@@ -38,17 +38,13 @@ Partial Public Class Form
     End Sub
 
     Private Sub オプション窓WToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles オプション窓WToolStripMenuItem.Click
-        Dim flgchk As Boolean = True
-
             Select Case オプション窓WToolStripMenuItem.Checked
 
                 Case False
                 Me.SplitContainer2.Panel2Collapsed = False
                 オプション窓WToolStripMenuItem.Checked = True
 
-                ' flgchk is always True here, so this branch is the Checked = True case and
-                ' collapses the pane again.
-                Case flgchk
+                Case True
                 Me.SplitContainer2.Panel2Collapsed = True
                 オプション窓WToolStripMenuItem.Checked = False
 
@@ -74,15 +70,11 @@ Partial Public Class Form
 
     Private Sub SetFileName()
         '選択されたノードの親ノードに応じ、「大分類名称」をセットする。
-        Dim SelNode As New TreeNode
-        Dim FileName As String = ""
-        Dim cntA As Byte = 0
         Dim strNodeName As String
 
         ' The selected node is used only for its Text, which must match one of the Case labels
         ' exactly.
-        SelNode = TreeView1.SelectedNode
-        strNodeName = SelNode.Text
+        strNodeName = TreeView1.SelectedNode.Text
 
         ' A node text not listed below leaves strFileName from the previous selection, so the page
         ' of the last listed topic is loaded again.
@@ -269,51 +261,40 @@ Partial Public Class Form
     End Sub
 
     Private Sub CadFileNameTabInitialProccess()
-        Dim CadFileNames As String()
-        Dim CategoriNames As String()
         ' Both arrays start as one empty string; with no radio button checked, the two lists are
         ' not cleared and one empty item is appended to each.
-        Dim tmpString As String() = {""}
-
-        CadFileNames = tmpString
-        tmpString = {""}
-        CategoriNames = tmpString
+        Dim CadFileNames As String() = {""}
+        Dim CategoriNames As String() = {""}
 
         If rdbCAD土木.Checked = True Then
             'Combo リスト初期化'
             Call Me.cobFileName.Items.Clear()
-            tmpString = {"CADファイル名称", "SAFファイル名称", "ラスタファイル名称"}
-            CadFileNames = tmpString
+            CadFileNames = {"CADファイル名称", "SAFファイル名称", "ラスタファイル名称"}
 
             'Combo リスト初期化'
             Call Me.cobCategori.Items.Clear()
-            tmpString = {"道路設計", "地下構造物設計", "地下駐車場設計", "トンネル構造物設計", "橋梁設計", "河川構造物設計", "海岸構造物設計", "砂防構造物設計", "ダム本体構造設計", "宅地開発設計", "管路設計"}
-            CategoriNames = tmpString
+            CategoriNames = {"道路設計", "地下構造物設計", "地下駐車場設計", "トンネル構造物設計", "橋梁設計", "河川構造物設計", "海岸構造物設計", "砂防構造物設計", "ダム本体構造設計", "宅地開発設計", "管路設計"}
         End If
         If rdbCAD機械.Checked = True Then
             'Combo リスト初期化'
             Call Me.cobFileName.Items.Clear()
             ' Mechanical offers only the CAD file name, matching the SAF and raster topics that
             ' disable the mechanical button.
-            tmpString = {"CADファイル名称"}
-            CadFileNames = tmpString
+            CadFileNames = {"CADファイル名称"}
 
             'Combo リスト初期化'
             Call Me.cobCategori.Items.Clear()
-            tmpString = {"水門設備", "揚排水ポンプ設備", "トンネル換気設備", "トンネル非常用施設", "消融雪設備", "道路排水設備", "共同溝付帯設備", "遠隔操作監視設備", "車両計測設備", "ダム施工機械設備"}
-            CategoriNames = tmpString
+            CategoriNames = {"水門設備", "揚排水ポンプ設備", "トンネル換気設備", "トンネル非常用施設", "消融雪設備", "道路排水設備", "共同溝付帯設備", "遠隔操作監視設備", "車両計測設備", "ダム施工機械設備"}
         End If
         If rdbCAD電気.Checked = True Then
 
             'Combo リスト初期化'
             Call Me.cobFileName.Items.Clear()
-            tmpString = {"CADファイル名称", "SAFファイル名称", "ラスタファイル名称"}
-            CadFileNames = tmpString
+            CadFileNames = {"CADファイル名称", "SAFファイル名称", "ラスタファイル名称"}
 
             'Combo リスト初期化'
             Call Me.cobCategori.Items.Clear()
-            tmpString = {"受変電施設設計", "トンネル防災施設設計", "照明施設設計", "共同溝電気施設設計", "配電線路設計", "単信無線施設設計", "テレメータ警報施設設計", "多重無線施設設計", "光ケーブル経路設計", "反射板上部工設計", "反射板基礎工設計", "鉄塔設計", "ラジオ再放送設備設計", "CCTV設備設計", "道路情報システム設計", "河川情報システム設計", "地震情報システム設計", "土砂災害情報システム設計", "画像情報システム設計", "ヘリコプタ画像伝送システム設計", "ネットワークシステム設計", "河川管理施設管理システム設計", "レーダ雨雪量計システム設計"}
-            CategoriNames = tmpString
+            CategoriNames = {"受変電施設設計", "トンネル防災施設設計", "照明施設設計", "共同溝電気施設設計", "配電線路設計", "単信無線施設設計", "テレメータ警報施設設計", "多重無線施設設計", "光ケーブル経路設計", "反射板上部工設計", "反射板基礎工設計", "鉄塔設計", "ラジオ再放送設備設計", "CCTV設備設計", "道路情報システム設計", "河川情報システム設計", "地震情報システム設計", "土砂災害情報システム設計", "画像情報システム設計", "ヘリコプタ画像伝送システム設計", "ネットワークシステム設計", "河川管理施設管理システム設計", "レーダ雨雪量計システム設計"}
 
         End If
 
@@ -324,32 +305,28 @@ Partial Public Class Form
         'ライフサイクル'
         Call Me.cobLifeCycle.Items.Clear()
         ' The life cycle is one fixed letter from these four, the same for every discipline.
-        tmpString = {"S", "D", "C", "M"}
-        CadFileNames = tmpString
+        CadFileNames = {"S", "D", "C", "M"}
         'ComboBoxにアイテムを設定する
         Me.cobLifeCycle.Items.AddRange(CadFileNames)
 
         '段目'
         Call Me.cobNum.Items.Clear()
         ' One character, 1 to 9 then A to Z, 35 values, with no 0.
-        tmpString = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
-        CadFileNames = tmpString
+        CadFileNames = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
         'ComboBoxにアイテムを設定する
         Me.cobNum.Items.AddRange(CadFileNames)
 
         '作成図面番号'
         Call Me.cobDrawNum.Items.Clear()
         ' Always three digits; 001 to 010, then 999.
-        tmpString = {"001", "002", "003", "004", "005", "006", "007", "008", "009", "010", "999"}
-        CadFileNames = tmpString
+        CadFileNames = {"001", "002", "003", "004", "005", "006", "007", "008", "009", "010", "999"}
         'ComboBoxにアイテムを設定する
         Me.cobDrawNum.Items.AddRange(CadFileNames)
 
         '作成図面_背景写真_番号'
         Call Me.cobBackNum.Items.Clear()
         ' Same 35 single-character values as cobNum.
-        tmpString = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
-        CadFileNames = tmpString
+        CadFileNames = {"1", "2", "3", "4", "5", "6", "7", "8", "9", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}
         'ComboBoxにアイテムを設定する
         Me.cobBackNum.Items.AddRange(CadFileNames)
 
