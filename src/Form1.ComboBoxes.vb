@@ -23,8 +23,6 @@ Partial Public Class Form
           ' The list is cleared inside the matching Case, before the new array is assigned. That
           ' way the AddRange after End Select appends to an empty list.
           Me.cobDrawCategori.Items.Clear()
-          ' This array wraps onto the next line with no underscore, using implicit line
-          ' continuation after a comma. Most other arrays here use the explicit " _" form.
           strCombo = {"位置図", "交差点位置図", "平面図", "縦断図", "標準横断図", "横断図",
                       "土積図", "小構造物図", "用排水系統図", "用排水工詳細図"}
         Case "地下構造物設計"
@@ -92,7 +90,6 @@ Partial Public Class Form
           strCombo = {"位置図", "平面図", "全体図", "一般図", "水密詳細図", "関係寸法図", "構造詳細図", "機械詳細図", "電気関連図"}
         Case "揚排水ポンプ設備"
           Me.cobDrawCategori.Items.Clear()
-          ' Implicit line continuation after a comma, as in the road design array.
           strCombo = {"位置図", "一般図", "据付平面図", "据付断面図", "基礎図", "配管系統図", "設備系統図", "単線結線図", "配管図", "配線図", "機械詳細図",
                       "電気関連図"}
         Case "トンネル換気設備"
