@@ -337,32 +337,22 @@ Partial Public Class Form
     End Sub
 
     Private Sub CadLayerMemberTabInitialProccess()
-        Dim tmpString As String()
-
         '責任主体'
         Call Me.cobLayer1.Items.Clear()
-        tmpString = {"S", "D", "C", "M"}
-        Me.cobLayer1.Items.AddRange(tmpString)
+        Me.cobLayer1.Items.AddRange({"S", "D", "C", "M"})
 
         '図面オブジェクト'
         Call Me.cobLayer2.Items.Clear()
-        If rdb土木.Checked = True Then
-            tmpString = {"TTL", "BGD", "BMK", "STR"}
-            Me.cobLayer2.Items.AddRange(tmpString)
+        If rdb土木.Checked = True Or rdb電気.Checked = True Then
+            Me.cobLayer2.Items.AddRange({"TTL", "BGD", "BMK", "STR"})
         End If
         If rdb機械.Checked = True Then
-            tmpString = {"TTL", "BGD", "BMK", "STR", "MCH"}
-            Me.cobLayer2.Items.AddRange(tmpString)
-        End If
-        If rdb電気.Checked = True Then
-            tmpString = {"TTL", "BGD", "BMK", "STR"}
-            Me.cobLayer2.Items.AddRange(tmpString)
+            Me.cobLayer2.Items.AddRange({"TTL", "BGD", "BMK", "STR", "MCH"})
         End If
 
         '作図要素'
         Call Me.cobLayer3.Items.Clear()
-        tmpString = {"FRAM", "LINE", "TXT", "HTXT", "DIM", "HCH"}
-        Me.cobLayer3.Items.AddRange(tmpString)
+        Me.cobLayer3.Items.AddRange({"FRAM", "LINE", "TXT", "HTXT", "DIM", "HCH"})
 
     End Sub
 
